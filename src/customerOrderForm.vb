@@ -107,6 +107,7 @@ Public Class customerOrderForm
             taxLabel.Text = MyOrder.Tax.ToString("C")
             MyOrder.TotalOrder()
             orderTotalLabel.Text = MyOrder.OrderTotal.ToString("C")
+            orderTotalForm.Instance.Show()
 
         End If
 

@@ -37,7 +37,7 @@ Partial Class orderTotalForm
         Me.orderTotalLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.orderTotalLabel.Location = New System.Drawing.Point(77, 9)
         Me.orderTotalLabel.Name = "orderTotalLabel"
-        Me.orderTotalLabel.Size = New System.Drawing.Size(42, 13)
+        Me.orderTotalLabel.Size = New System.Drawing.Size(42, 21)
         Me.orderTotalLabel.TabIndex = 1
         '
         'orderTotalForm

@@ -3,14 +3,14 @@ Option Strict On
 
 Public Class customerOrderForm
 
-    Dim MyOrder As AllOrderComputations
+    Dim MyOrder As New AllOrderComputations
 
     Private Sub enterButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterButton.Click
 
         myErrorProvider.Clear()
 
-        ' Checks run in order (price blank, price non-numeric, quantity blank, quantity
-        ' non-numeric), so only the first problem is flagged and focused.
+        ' Checks run in order (price blank, price non-numeric, quantity blank, quantity not a
+        ' whole number), so only the first problem is flagged and focused.
         If priceTextbox.Text = "" Then
             myErrorProvider.Clear()
             myErrorProvider.SetError(priceTextbox, "Price cannot be left blank.")
@@ -24,13 +24,13 @@ Public Class customerOrderForm
             myErrorProvider.Clear()
             myErrorProvider.SetError(quantityTextbox, "Quantity cannot be left blank.")
             quantityTextbox.Focus()
-        ElseIf IsNumeric(quantityTextbox.Text) Then
+        ElseIf Integer.TryParse(quantityTextbox.Text, Nothing) Then
             Dim MyExc As ApplicationException
             Try
                 ' A new object is made on each successful Enter, so MyOrder holds only the most
                 ' recent item, and See Total works from that item.
                 MyOrder = New AllOrderComputations
-                MyOrder.Price = Decimal.Parse(priceTextbox.Text)
+                MyOrder.Price = CDec(priceTextbox.Text)
                 MyOrder.Quantity = Integer.Parse(quantityTextbox.Text)
                 MyOrder.ComputeExtendedPrice()
                 MyOrder.ComputeSubTotal()

@@ -36,6 +36,8 @@ Public Class CustomerOrderFormTests
         EnterItem("5", "2")
         Assert.Equal(10D.ToString("C2"), form.extendedPriceLabel.Text)
         Assert.Equal((before + 40D).ToString("C2"), form.subtotalLabel.Text)
+        EnterItem(10D.ToString("C"), "2")
+        Assert.Equal((before + 60D).ToString("C2"), form.subtotalLabel.Text)
         Assert.Equal("", form.priceTextbox.Text)
         Assert.Equal("", form.quantityTextbox.Text)
     End Sub
@@ -45,6 +47,7 @@ Public Class CustomerOrderFormTests
     <InlineData("abc", "2", True, "Price must be a valid number.")>
     <InlineData("5", "", False, "Quantity cannot be left blank.")>
     <InlineData("5", "x", False, "Quantity must be a valid number.")>
+    <InlineData("5", "2.5", False, "Quantity must be a valid number.")>
     <InlineData("0", "2", True, "Price must be greater than zero.")>
     <InlineData("5", "-1", False, "Quantity must be greater than zero.")>
     Public Sub Enter_RefusesBadInputBesideItsBox(price As String, quantity As String, onPrice As Boolean, message As String)
@@ -54,6 +57,14 @@ Public Class CustomerOrderFormTests
         Assert.Equal(message, form.myErrorProvider.GetError(box))
         Assert.Equal(before, OrderComputations.SubTotal)
         Assert.Equal(quantity, form.quantityTextbox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SeeTotal_BeforeAnyItemChargesShipping()
+        form.UPSRadioButton.Checked = True
+        form.seeTotalButton.PerformClick()
+        Assert.Equal(5D.ToString("C"), form.shippingLabel.Text)
+        Assert.Equal((OrderComputations.SubTotal + 5D).ToString("C"), form.orderTotalLabel.Text)
     End Sub
 
     <Fact>
